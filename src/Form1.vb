@@ -25,7 +25,7 @@ Public Class Form1
             ColorListBox1.Items.Clear()
 
             ' Specify the URL of the API you want to request data from
-            Dim apiUrl As String = "http://gameclub.example/games/search_board_games.php?query=" + TextBox1.Text
+            Dim apiUrl As String = ConfigurationManager.AppSettings("GamesServiceUrl") + "search_board_games.php?query=" + TextBox1.Text
 
             ' Create an HttpClient instance
             Dim client As HttpClient = New HttpClient()
@@ -135,7 +135,7 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Specify the URL of the API you want to request data from
-        Dim apiUrl As String = "http://gameclub.example/games/get_board_games.php"
+        Dim apiUrl As String = ConfigurationManager.AppSettings("GamesServiceUrl") + "get_board_games.php"
 
         ' Create an HttpClient instance
         Dim client As HttpClient = New HttpClient()
@@ -244,7 +244,7 @@ Public Class Form1
         Form1.ColorListBox1.Items.Clear()
 
         ' Specify the URL of the API you want to request data from
-        Dim apiUrl As String = "http://gameclub.example/games/get_board_games.php"
+        Dim apiUrl As String = ConfigurationManager.AppSettings("GamesServiceUrl") + "get_board_games.php"
 
         ' Create an HttpClient instance
         Dim client As HttpClient = New HttpClient()
@@ -363,7 +363,7 @@ Public Class Form1
 
         Dim selectedGameItem As ColorListBoxItem = ColorListBox1.SelectedItem
         If Not selectedGameItem.BGGGameID = vbNullString Then
-            Dim GameURL As String = "https://api.geekdo.com/xmlapi/boardgame/" + selectedGameItem.BGGGameID + "?"
+            Dim GameURL As String = ConfigurationManager.AppSettings("BggApiUrl") + selectedGameItem.BGGGameID + "?"
 
 
             lblGameTitle.Text = selectedGameItem.Text

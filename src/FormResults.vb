@@ -11,7 +11,7 @@ Public Class FormResults
     ''' Set once in the constructor and appended unchanged to _apiUrl for the lookup.
     ''' </summary>
     Private ReadOnly _barcode As String
-    Private ReadOnly _apiUrl As String = "https://api.gameupc.com/dev/upc/"
+    Private ReadOnly _apiUrl As String = ConfigurationManager.AppSettings("GameUpcApiUrl")
     Private ReadOnly _apiKey As String = "YOUR_API_KEY"
 
     Public Sub New(barcode As String)

@@ -5,7 +5,7 @@ Public Class MySQLDB
     ''' Returns an unopened connection; the caller must open and dispose it.
     ''' </summary>
     Public Shared Function createConnection() As MySqlConnection
-        Dim Server As String = "db.example"
+        Dim Server As String = ConfigurationManager.AppSettings("DatabaseServer")
         Dim Username As String = "games_user"
         Dim Password As String = "YOUR_PASSWORD_HERE"
         Dim DB As String = "games_db"

@@ -7,7 +7,7 @@ Imports Newtonsoft.Json.Linq
 Public Class frmModifyLocations
     Private Sub frmModifyLocations_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim apiUrl As String = "http://games-catalog.example/games/get_board_games_nl.php"
+        Dim apiUrl As String = ConfigurationManager.AppSettings("GamesServiceUrl") + "get_board_games_nl.php"
 
         ' Create an HttpClient instance
         Dim client As New HttpClient()
@@ -60,7 +60,7 @@ Public Class frmModifyLocations
     End Function
     Private Sub ComboBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
         ' The title is escaped so that spaces or "&" in a name don't break the query string.
-        Dim apiUrl As String = "http://games-catalog.example/games/search_board_games_bytitle.php?query=" + Uri.EscapeDataString(ComboBox1.Text)
+        Dim apiUrl As String = ConfigurationManager.AppSettings("GamesServiceUrl") + "search_board_games_bytitle.php?query=" + Uri.EscapeDataString(ComboBox1.Text)
 
         ' Create an HttpClient instance
         Dim client As New HttpClient()
