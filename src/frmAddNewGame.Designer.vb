@@ -36,7 +36,6 @@ Partial Class frmAddNewGame
         'GroupBox4
         '
         Me.GroupBox4.Controls.Add(Me.TextBox1)
-        Me.GroupBox4.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox4.Location = New System.Drawing.Point(12, 12)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(601, 62)
@@ -46,6 +45,7 @@ Partial Class frmAddNewGame
         '
         'TextBox1
         '
+        Me.TextBox1.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox1.Location = New System.Drawing.Point(6, 21)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(589, 33)
@@ -54,7 +54,6 @@ Partial Class frmAddNewGame
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.tbBGGID)
-        Me.GroupBox1.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox1.Location = New System.Drawing.Point(12, 80)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(250, 62)
@@ -64,6 +63,7 @@ Partial Class frmAddNewGame
         '
         'tbBGGID
         '
+        Me.tbBGGID.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tbBGGID.Location = New System.Drawing.Point(6, 21)
         Me.tbBGGID.Name = "tbBGGID"
         Me.tbBGGID.Size = New System.Drawing.Size(238, 33)

@@ -1,0 +1,110 @@
+''' <summary>
+''' Drives the forms as a person would, on the test's own thread: pumps the message loop, answers
+''' message boxes and finds the forms that the program opened; seeds and removes test rows.
+''' </summary>
+Friend Module Ui
+    Friend ReadOnly Property Forms As RenroLor.My.MyProject.MyForms
+        Get
+            Return RenroLor.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Pumps the message loop until the condition holds; False after ten seconds.</summary>
+    Friend Function PumpUntil(condition As Func(Of Boolean)) As Boolean
+        Dim deadline As Date = Date.Now.AddSeconds(10)
+        Do Until condition()
+            If Date.Now > deadline Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>Runs the action from the message loop as soon as the condition holds, even inside a
+    ''' modal dialog's own loop.</summary>
+    Friend Sub WhenReady(condition As Func(Of Boolean), action As Action)
+        Dim timer As New Timer() With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   If condition() Then
+                                       timer.Stop()
+                                       action()
+                                   End If
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Does what opens a message box, presses its OK and returns its text.</summary>
+    Friend Function MessageFrom(doIt As Action) As String
+        Dim text As String = Nothing
+        WhenReady(Function() Open(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm"),
+                  Sub()
+                      Dim box As Form = Open(Of Form)().First(Function(f) f.GetType().Name = "MessageBoxForm")
+                      text = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                      box.Close()
+                  End Sub)
+        doIt()
+        Assert.That(PumpUntil(Function() text IsNot Nothing), "no message box")
+        Return text
+    End Function
+
+    Friend Function Open(Of T As Form)() As List(Of T)
+        Return Application.OpenForms.OfType(Of T)().ToList()
+    End Function
+
+    Friend Function Database(sql As String, ParamArray values As Object()) As MySqlCommand
+        Dim connection As MySqlConnection = MySQLDB.createConnection()
+        connection.Open()
+        Dim command As New MySqlCommand(sql, connection)
+        For i As Integer = 0 To values.Length - 1
+            command.Parameters.AddWithValue("@" & i, values(i))
+        Next
+        Return command
+    End Function
+
+    Friend Sub Seed(name As String, shelf As String, gameid As String)
+        Using command As MySqlCommand = Database("INSERT INTO board_games (name, shelf, gameid) VALUES (@0, @1, @2)", name, shelf, gameid)
+            command.ExecuteNonQuery()
+            command.Connection.Close()
+        End Using
+    End Sub
+
+    ''' <summary>The row's shelf, gameid and barcode, or Nothing when there is no row of that name.</summary>
+    Friend Function Row(name As String) As String()
+        Using command As MySqlCommand = Database("SELECT shelf, gameid, barcode FROM board_games WHERE name = @0", name)
+            Using reader As MySqlDataReader = command.ExecuteReader()
+                Dim found As String() = If(reader.Read(), {reader.GetString(0), reader.GetString(1), reader.GetString(2)}, Nothing)
+                command.Connection.Close()
+                Return found
+            End Using
+        End Using
+    End Function
+
+    Friend Function Names(Optional sql As String = "SELECT name FROM board_games ORDER BY name") As List(Of String)
+        Dim found As New List(Of String)
+        Using command As MySqlCommand = Database(sql)
+            Using reader As MySqlDataReader = command.ExecuteReader()
+                While reader.Read()
+                    found.Add(reader.GetString(0))
+                End While
+            End Using
+            command.Connection.Close()
+        End Using
+        Return found
+    End Function
+
+    Friend Function Listed(list As ColorListBox) As List(Of String)
+        Return list.Items.Cast(Of ColorListBoxItem)().Select(Function(i) i.Text).ToList()
+    End Function
+
+    ''' <summary>Removes the rows that the tests added and closes every form but the kiosk.</summary>
+    Friend Sub CleanUp()
+        Using command As MySqlCommand = Database("DELETE FROM board_games WHERE name LIKE 'zz Test%'")
+            command.ExecuteNonQuery()
+            command.Connection.Close()
+        End Using
+        For Each f As Form In Open(Of Form)().Where(Function(o) Not TypeOf o Is Form1)
+            f.Close()
+        Next
+        Application.DoEvents()
+    End Sub
+End Module
