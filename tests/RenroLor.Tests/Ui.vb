@@ -51,45 +51,42 @@ Friend Module Ui
         Return Application.OpenForms.OfType(Of T)().ToList()
     End Function
 
-    Friend Function Database(sql As String, ParamArray values As Object()) As MySqlCommand
-        Dim connection As MySqlConnection = MySQLDB.createConnection()
-        connection.Open()
-        Dim command As New MySqlCommand(sql, connection)
-        For i As Integer = 0 To values.Length - 1
-            command.Parameters.AddWithValue("@" & i, values(i))
-        Next
-        Return command
+    ''' <summary>Runs the work on a command for the SQL, with the values as @0, @1, …, on a connection of
+    ''' its own from MySQLDB.</summary>
+    Private Function Run(Of T)(sql As String, values As Object(), work As Func(Of MySqlCommand, T)) As T
+        Using connection As MySqlConnection = MySQLDB.createConnection()
+            connection.Open()
+            Dim command As New MySqlCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@" & i, values(i))
+            Next
+            Return work(command)
+        End Using
+    End Function
+
+    Private Function Rows(sql As String, ParamArray values As Object()) As List(Of String())
+        Return Run(sql, values, Function(command)
+                                    Dim found As New List(Of String())
+                                    Using reader As MySqlDataReader = command.ExecuteReader()
+                                        While reader.Read()
+                                            found.Add(Enumerable.Range(0, reader.FieldCount).Select(Function(i) reader.GetString(i)).ToArray())
+                                        End While
+                                    End Using
+                                    Return found
+                                End Function)
     End Function
 
     Friend Sub Seed(name As String, shelf As String, gameid As String)
-        Using command As MySqlCommand = Database("INSERT INTO board_games (name, shelf, gameid) VALUES (@0, @1, @2)", name, shelf, gameid)
-            command.ExecuteNonQuery()
-            command.Connection.Close()
-        End Using
+        Run("INSERT INTO board_games (name, shelf, gameid) VALUES (@0, @1, @2)", {name, shelf, gameid}, Function(command) command.ExecuteNonQuery())
     End Sub
 
     ''' <summary>The row's shelf, gameid and barcode, or Nothing when there is no row of that name.</summary>
     Friend Function Row(name As String) As String()
-        Using command As MySqlCommand = Database("SELECT shelf, gameid, barcode FROM board_games WHERE name = @0", name)
-            Using reader As MySqlDataReader = command.ExecuteReader()
-                Dim found As String() = If(reader.Read(), {reader.GetString(0), reader.GetString(1), reader.GetString(2)}, Nothing)
-                command.Connection.Close()
-                Return found
-            End Using
-        End Using
+        Return Rows("SELECT shelf, gameid, barcode FROM board_games WHERE name = @0", name).FirstOrDefault()
     End Function
 
     Friend Function Names(Optional sql As String = "SELECT name FROM board_games ORDER BY name") As List(Of String)
-        Dim found As New List(Of String)
-        Using command As MySqlCommand = Database(sql)
-            Using reader As MySqlDataReader = command.ExecuteReader()
-                While reader.Read()
-                    found.Add(reader.GetString(0))
-                End While
-            End Using
-            command.Connection.Close()
-        End Using
-        Return found
+        Return Rows(sql).Select(Function(r) r(0)).ToList()
     End Function
 
     Friend Function Listed(list As ColorListBox) As List(Of String)
@@ -98,10 +95,7 @@ Friend Module Ui
 
     ''' <summary>Removes the rows that the tests added and closes every form but the kiosk.</summary>
     Friend Sub CleanUp()
-        Using command As MySqlCommand = Database("DELETE FROM board_games WHERE name LIKE 'zz Test%'")
-            command.ExecuteNonQuery()
-            command.Connection.Close()
-        End Using
+        Run("DELETE FROM board_games WHERE name LIKE 'zz Test%'", {}, Function(command) command.ExecuteNonQuery())
         For Each f As Form In Open(Of Form)().Where(Function(o) Not TypeOf o Is Form1)
             f.Close()
         Next
