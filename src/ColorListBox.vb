@@ -10,14 +10,12 @@ Public Class ColorListBox
     Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
         e.DrawBackground()
         If e.Index >= 0 AndAlso e.Index < Items.Count Then
-            Dim item As ColorListBoxItem = TryCast(Items(e.Index), ColorListBoxItem)
-            If item IsNot Nothing Then
-                If item.Image IsNot Nothing Then
-                    e.Graphics.DrawImage(item.Image, e.Bounds.Left, e.Bounds.Top, ImageWidth, ItemHeight)
-                End If
-                Dim textColor As Color = If((e.State And DrawItemState.Selected) = DrawItemState.Selected, SystemColors.HighlightText, item.ForeColor)
-                TextRenderer.DrawText(e.Graphics, item.Text, e.Font, New Rectangle(e.Bounds.Left + ImageWidth + 4, e.Bounds.Top, e.Bounds.Width - ImageWidth - 4, e.Bounds.Height), textColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+            Dim item As ColorListBoxItem = DirectCast(Items(e.Index), ColorListBoxItem)
+            If item.Image IsNot Nothing Then
+                e.Graphics.DrawImage(item.Image, e.Bounds.Left, e.Bounds.Top, ImageWidth, ItemHeight)
             End If
+            Dim textColor As Color = If((e.State And DrawItemState.Selected) = DrawItemState.Selected, SystemColors.HighlightText, item.ForeColor)
+            TextRenderer.DrawText(e.Graphics, item.Text, e.Font, New Rectangle(e.Bounds.Left + ImageWidth + 4, e.Bounds.Top, e.Bounds.Width - ImageWidth - 4, e.Bounds.Height), textColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
         End If
         e.DrawFocusRectangle()
         MyBase.OnDrawItem(e)
