@@ -31,7 +31,15 @@ Public Class Form1
             Dim client As HttpClient = New HttpClient()
 
             ' Send a GET request to the API and retrieve the response
-            Dim response As HttpResponseMessage = client.GetAsync(apiUrl).Result
+            Dim response As HttpResponseMessage
+            Try
+                response = client.GetAsync(apiUrl).Result
+            Catch ex As Exception
+                ' The service is unreachable or timed out: the list stays empty, as on an unsuccessful request
+                Console.WriteLine($"Error: {ex.Message}")
+                client.Dispose()
+                Return
+            End Try
 
             ' Verify that the request was successful
             If response.IsSuccessStatusCode Then
@@ -123,7 +131,8 @@ Public Class Form1
                 Console.WriteLine($"Error: {response.StatusCode} - {response.ReasonPhrase}")
             End If
 
-            ' Dispose the HttpClient
+            ' Dispose the response and the HttpClient
+            response.Dispose()
             client.Dispose()
         End If
     End Sub
@@ -141,7 +150,15 @@ Public Class Form1
         Dim client As HttpClient = New HttpClient()
 
         ' Send a GET request to the API and retrieve the response
-        Dim response As HttpResponseMessage = client.GetAsync(apiUrl).Result
+        Dim response As HttpResponseMessage
+        Try
+            response = client.GetAsync(apiUrl).Result
+        Catch ex As Exception
+            ' The service is unreachable or timed out: the list stays empty, as on an unsuccessful request
+            Console.WriteLine($"Error: {ex.Message}")
+            client.Dispose()
+            Return
+        End Try
 
         ' Verify that the request was successful
         If response.IsSuccessStatusCode Then
@@ -233,7 +250,8 @@ Public Class Form1
             Console.WriteLine($"Error: {response.StatusCode} - {response.ReasonPhrase}")
         End If
 
-        ' Dispose the HttpClient
+        ' Dispose the response and the HttpClient
+        response.Dispose()
         client.Dispose()
 
 
@@ -250,7 +268,15 @@ Public Class Form1
         Dim client As HttpClient = New HttpClient()
 
         ' Send a GET request to the API and retrieve the response
-        Dim response As HttpResponseMessage = client.GetAsync(apiUrl).Result
+        Dim response As HttpResponseMessage
+        Try
+            response = client.GetAsync(apiUrl).Result
+        Catch ex As Exception
+            ' The service is unreachable or timed out: the list stays empty, as on an unsuccessful request
+            Console.WriteLine($"Error: {ex.Message}")
+            client.Dispose()
+            Return
+        End Try
 
         ' Verify that the request was successful
         If response.IsSuccessStatusCode Then
@@ -342,7 +368,8 @@ Public Class Form1
             Console.WriteLine($"Error: {response.StatusCode} - {response.ReasonPhrase}")
         End If
 
-        ' Dispose the HttpClient
+        ' Dispose the response and the HttpClient
+        response.Dispose()
         client.Dispose()
 
     End Sub
@@ -362,7 +389,7 @@ Public Class Form1
 
 
         Dim selectedGameItem As ColorListBoxItem = ColorListBox1.SelectedItem
-        If Not selectedGameItem.BGGGameID = vbNullString Then
+        If selectedGameItem IsNot Nothing AndAlso Not selectedGameItem.BGGGameID = vbNullString Then
             Dim GameURL As String = ConfigurationManager.AppSettings("BggApiUrl") + selectedGameItem.BGGGameID + "?"
 
 

@@ -87,10 +87,14 @@ Public Class FormResults
             Dim client As New Net.WebClient()
             ' This runs on the UI thread, so the form waits until the download finishes or fails.
             Dim imageBytes As Byte() = client.DownloadData(imageUrl)
+            client.Dispose()
 
-            ' Convert the bytes to a memory stream and load into PictureBox
-            Using ms As New System.IO.MemoryStream(imageBytes)
-                PictureBox1.Image = System.Drawing.Image.FromStream(ms)
+            ' Convert the bytes to a memory stream and load a copy into PictureBox, since an image read
+            ' from a stream needs that stream for its whole life; the previous image is released
+            Using ms As New System.IO.MemoryStream(imageBytes), loaded As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                Dim previous As System.Drawing.Image = PictureBox1.Image
+                PictureBox1.Image = New System.Drawing.Bitmap(loaded)
+                previous?.Dispose()
             End Using
         Catch ex As Exception
             ' A download or decode failure only shows a message; the earlier image stays in place.

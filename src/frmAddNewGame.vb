@@ -9,8 +9,6 @@ Public Class frmAddNewGame
     Friend barcode As String = ""
 
     Private Sub btnBarcode_Click(sender As Object, e As EventArgs) Handles btnBarcode.Click
-        ' Shown without ShowDialog: its 0 and 1 keys carry DialogResult.Cancel, which would close
-        ' a modal form.
         Dim fBarcode As New frmBarcodeCapture()
         fBarcode.Show()
     End Sub

@@ -51,7 +51,6 @@ Partial Class frmBarcodeCapture
         '
         'btnBGGID0
         '
-        Me.btnBGGID0.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnBGGID0.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnBGGID0.Location = New System.Drawing.Point(12, 225)
         Me.btnBGGID0.Name = "btnBGGID0"
@@ -143,7 +142,6 @@ Partial Class frmBarcodeCapture
         '
         'btnBGGID1
         '
-        Me.btnBGGID1.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnBGGID1.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnBGGID1.Location = New System.Drawing.Point(12, 54)
         Me.btnBGGID1.Name = "btnBGGID1"

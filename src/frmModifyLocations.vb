@@ -13,7 +13,15 @@ Public Class frmModifyLocations
         Dim client As New HttpClient()
 
         ' Make a GET request synchronously
-        Dim response As HttpResponseMessage = client.GetAsync(apiUrl).Result
+        Dim response As HttpResponseMessage
+        Try
+            response = client.GetAsync(apiUrl).Result
+        Catch ex As Exception
+            ' The service is unreachable or timed out: handled as an unsuccessful request
+            Console.WriteLine($"Error: {ex.Message}")
+            client.Dispose()
+            Return
+        End Try
 
         ' Check if the request was successful (status code 200)
         If response.IsSuccessStatusCode Then
@@ -42,6 +50,7 @@ Public Class frmModifyLocations
         End If
 
         ' Clean up resources
+        response.Dispose()
         client.Dispose()
 
 
@@ -66,7 +75,15 @@ Public Class frmModifyLocations
         Dim client As New HttpClient()
 
         ' Make a GET request synchronously
-        Dim response As HttpResponseMessage = client.GetAsync(apiUrl).Result
+        Dim response As HttpResponseMessage
+        Try
+            response = client.GetAsync(apiUrl).Result
+        Catch ex As Exception
+            ' The service is unreachable or timed out: handled as an unsuccessful request
+            Console.WriteLine($"Error: {ex.Message}")
+            client.Dispose()
+            Return
+        End Try
 
         ' Check if the request was successful (status code 200)
         If response.IsSuccessStatusCode Then
@@ -143,6 +160,9 @@ Public Class frmModifyLocations
 
         End If
 
+        response.Dispose()
+        client.Dispose()
+
     End Sub
 
     Private Sub Button42_Click(sender As Object, e As EventArgs) Handles Button42.Click
@@ -165,21 +185,22 @@ Public Class frmModifyLocations
         ' Update details in the database
 
         Try
-            Dim connection As MySql.Data.MySqlClient.MySqlConnection = MySQLDB.createConnection()
-            connection.Open()
+            Using connection As MySql.Data.MySqlClient.MySqlConnection = MySQLDB.createConnection()
+                connection.Open()
 
-            ' Rows are matched by name, so every row with that name is updated. A name with no row
-            ' updates nothing and raises no error.
-            Dim updateQuery As String = "UPDATE board_games SET shelf = @shelf, gameid = @bggid WHERE name = @name"
+                ' Rows are matched by name, so every row with that name is updated. A name with no row
+                ' updates nothing and raises no error.
+                Dim updateQuery As String = "UPDATE board_games SET shelf = @shelf, gameid = @bggid WHERE name = @name"
 
-            Dim updateCommand As New MySql.Data.MySqlClient.MySqlCommand()
-            updateCommand.Connection = connection
-            updateCommand.CommandText = updateQuery
-            updateCommand.Parameters.AddWithValue("@shelf", shelf)
-            updateCommand.Parameters.AddWithValue("@bggid", bggid)
-            updateCommand.Parameters.AddWithValue("@name", name)
+                Dim updateCommand As New MySql.Data.MySqlClient.MySqlCommand()
+                updateCommand.Connection = connection
+                updateCommand.CommandText = updateQuery
+                updateCommand.Parameters.AddWithValue("@shelf", shelf)
+                updateCommand.Parameters.AddWithValue("@bggid", bggid)
+                updateCommand.Parameters.AddWithValue("@name", name)
 
-            updateCommand.ExecuteNonQuery()
+                updateCommand.ExecuteNonQuery()
+            End Using
 
             Dim response = MsgBox("Game updated successfully.", vbInformation, "Game Updated Successfully")
             If response = MsgBoxResult.Yes Then

@@ -102,6 +102,34 @@ Public Class KioskTests
     End Sub
 
     <Test>
+    Public Sub WithTheGamesServiceUnreachableTheKioskAndModifyStayOpenWithEmptyListsAndModifyStillSaves()
+        Seed("zz Test Offline", "", "12")
+        Dim modify As frmModifyLocations = Forms.frmModifyLocations
+        modify.Show()
+        WithGamesServiceDown(
+            Sub()
+                Forms.Form1 = Nothing
+                Dim kiosk As Form1 = Forms.Form1
+                kiosk.Show()
+                Assert.That(Listed(kiosk.ColorListBox1), [Is].Empty)
+                kiosk.btnKeyPadA.PerformClick()
+                Assert.That(kiosk.TextBox1.Text, [Is].EqualTo("A"))
+                Assert.That(Listed(kiosk.ColorListBox1), [Is].Empty)
+
+                modify.ComboBox1.SelectedItem = "zz Test Offline"
+                Assert.That(modify.tbBGGID.Text, [Is].Empty)
+                modify.cabinetA.Checked = True
+                modify.shelf1.Checked = True
+                Assert.That(MessageFrom(Sub() modify.Button40.PerformClick()), [Is].EqualTo("Game updated successfully."))
+                Assert.That(Row("zz Test Offline")(0), [Is].EqualTo("A1"))
+                Assert.That(modify.Visible, [Is].False)
+
+                Forms.frmModifyLocations.Show()
+                Assert.That(Forms.frmModifyLocations.ComboBox1.Items, [Is].Empty)
+            End Sub)
+    End Sub
+
+    <Test>
     Public Sub AddNewGameRefusesAnEmptyNameAndSavesANamedGameThatModifyThenLists()
         Dim add As frmAddNewGame = Forms.frmAddNewGame
         add.Show()

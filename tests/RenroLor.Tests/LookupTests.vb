@@ -42,6 +42,9 @@ Public Class LookupTests
         Assert.That(kiosk.TextBox2.Text, [Is].EqualTo("Description not found in XML."))
         Assert.That(kiosk.grpAboutSelected.Visible)
 
+        kiosk.ColorListBox1.SelectedIndex = -1
+        Assert.That(kiosk.grpAboutSelected.Visible, [Is].False)
+
         SelectGame(kiosk, "zz Test No Id")
         Assert.That(kiosk.grpAboutSelected.Visible, [Is].False)
     End Sub
@@ -56,6 +59,7 @@ Public Class LookupTests
         Next
         Assert.That(capture.tbBGGID.Text, [Is].EqualTo("1234567890"))
         Assert.That(capture.Visible)
+        Assert.That(capture.DialogResult, [Is].EqualTo(DialogResult.None))
 
         capture.Button1.PerformClick()
         Assert.That(capture.tbBGGID.Text, [Is].EqualTo("123456789"))

@@ -33,18 +33,22 @@ Friend Module Ui
         timer.Start()
     End Sub
 
-    ''' <summary>Does what opens a message box, presses its OK and returns its text.</summary>
+    ''' <summary>Does what opens message boxes, presses OK on each that shows until the first has
+    ''' come, and returns their texts, one a line.</summary>
     Friend Function MessageFrom(doIt As Action) As String
-        Dim text As String = Nothing
-        WhenReady(Function() Open(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm"),
-                  Sub()
-                      Dim box As Form = Open(Of Form)().First(Function(f) f.GetType().Name = "MessageBoxForm")
-                      text = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-                      box.Close()
-                  End Sub)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer() With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Open(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm")
+                                       texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                                       box.Close()
+                                   Next
+                               End Sub
+        timer.Start()
         doIt()
-        Assert.That(PumpUntil(Function() text IsNot Nothing), "no message box")
-        Return text
+        Assert.That(PumpUntil(Function() texts.Count > 0), "no message box")
+        timer.Stop()
+        Return String.Join(vbLf, texts)
     End Function
 
     Friend Function Open(Of T As Form)() As List(Of T)
@@ -92,6 +96,24 @@ Friend Module Ui
     Friend Function Listed(list As ColorListBox) As List(Of String)
         Return list.Items.Cast(Of ColorListBoxItem)().Select(Function(i) i.Text).ToList()
     End Function
+
+    ''' <summary>Runs the action with GamesServiceUrl pointing at a port of this machine where nothing
+    ''' listens, then restores it and drops the kiosk so that the next test loads it afresh. Mono reads
+    ''' appSettings afresh from its loaded configuration at each call, so the test changes it there.</summary>
+    Friend Sub WithGamesServiceDown(action As Action)
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Instance
+        Dim system As Object = GetType(Configuration.ConfigurationManager).GetField("configSystem", flags).GetValue(Nothing)
+        Dim loaded As Configuration.Configuration = system.GetType().GetProperty("Configuration", flags).GetValue(system)
+        Dim setting As Configuration.KeyValueConfigurationElement = loaded.AppSettings.Settings("GamesServiceUrl")
+        Dim url As String = setting.Value
+        setting.Value = New UriBuilder(url) With {.Port = 1}.ToString()
+        Try
+            action()
+        Finally
+            setting.Value = url
+            Forms.Form1 = Nothing
+        End Try
+    End Sub
 
     ''' <summary>Removes the rows that the tests added and closes every form but the kiosk.</summary>
     Friend Sub CleanUp()
