@@ -33,8 +33,8 @@ Friend Module Ui
         timer.Start()
     End Sub
 
-    ''' <summary>Does what opens message boxes, presses OK on each that shows until the first has
-    ''' come, and returns their texts, one a line.</summary>
+    ''' <summary>Does what opens message boxes, presses OK on each that shows until the action has
+    ''' returned and at least one has come, and returns their texts, one a line.</summary>
     Friend Function MessageFrom(doIt As Action) As String
         Dim texts As New List(Of String)
         Dim timer As New Timer() With {.Interval = 50}
