@@ -51,7 +51,6 @@ Public Class Form1
 
                 ' Access the individual items of the list
                 For Each item As JObject In json
-                    Dim gameid As String = item("id").ToString()
                     Dim name As String = item("name").ToString()
                     Dim shelf As String = item("shelf").ToString()
                     Dim bggid As String = item("gameid").ToString()
@@ -170,7 +169,6 @@ Public Class Form1
 
             ' Access the individual items of the list
             For Each item As JObject In json
-                Dim gameid As String = item("id").ToString()
                 Dim name As String = item("name").ToString()
                 Dim shelf As String = item("shelf").ToString()
                 Dim bggid As String = item("gameid").ToString()
@@ -288,7 +286,6 @@ Public Class Form1
 
             ' Access the individual items of the list
             For Each item As JObject In json
-                Dim gameid As String = item("id").ToString()
                 Dim name As String = item("name").ToString()
                 Dim shelf As String = item("shelf").ToString()
                 Dim bggid As String = item("gameid").ToString()

@@ -33,10 +33,7 @@ Public Class frmModifyLocations
 
             ' Do something with the parsed data
             For Each obj As JObject In jsonArray
-                Dim gid As String = obj("id").ToString()
                 Dim name As String = obj("name").ToString()
-                Dim shelf As String = obj("shelf").ToString()
-                Dim gameid As String = obj("gameid").ToString()
 
                 ' Only the name goes into the list, in the order the service returns it, and
                 ' duplicates are kept.
@@ -95,8 +92,6 @@ Public Class frmModifyLocations
 
             ' Do something with the parsed data
             For Each obj As JObject In jsonArray
-                Dim gid As String = obj("id").ToString()
-                Dim name As String = obj("name").ToString()
                 Dim shelf As String = obj("shelf").ToString()
                 Dim gameid As String = obj("gameid").ToString()
                 ' Shelf codes are a cabinet letter plus a shelf digit, the same form Save builds.
