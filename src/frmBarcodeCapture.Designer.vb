@@ -24,17 +24,17 @@ Partial Class frmBarcodeCapture
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmBarcodeCapture))
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.btnBGGID0 = New System.Windows.Forms.Button()
-        Me.btnBGGID9 = New System.Windows.Forms.Button()
-        Me.btnBGGID8 = New System.Windows.Forms.Button()
-        Me.btnBGGID7 = New System.Windows.Forms.Button()
-        Me.btnBGGID6 = New System.Windows.Forms.Button()
-        Me.btnBGGID5 = New System.Windows.Forms.Button()
-        Me.btnBGGID4 = New System.Windows.Forms.Button()
-        Me.btnBGGID3 = New System.Windows.Forms.Button()
-        Me.btnBGGID2 = New System.Windows.Forms.Button()
-        Me.btnBGGID1 = New System.Windows.Forms.Button()
-        Me.tbBGGID = New System.Windows.Forms.TextBox()
+        Me.btnBarcode0 = New System.Windows.Forms.Button()
+        Me.btnBarcode9 = New System.Windows.Forms.Button()
+        Me.btnBarcode8 = New System.Windows.Forms.Button()
+        Me.btnBarcode7 = New System.Windows.Forms.Button()
+        Me.btnBarcode6 = New System.Windows.Forms.Button()
+        Me.btnBarcode5 = New System.Windows.Forms.Button()
+        Me.btnBarcode4 = New System.Windows.Forms.Button()
+        Me.btnBarcode3 = New System.Windows.Forms.Button()
+        Me.btnBarcode2 = New System.Windows.Forms.Button()
+        Me.btnBarcode1 = New System.Windows.Forms.Button()
+        Me.tbBarcode = New System.Windows.Forms.TextBox()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -49,114 +49,114 @@ Partial Class frmBarcodeCapture
         Me.Button1.Text = "<<"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'btnBGGID0
+        'btnBarcode0
         '
-        Me.btnBGGID0.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID0.Location = New System.Drawing.Point(12, 225)
-        Me.btnBGGID0.Name = "btnBGGID0"
-        Me.btnBGGID0.Size = New System.Drawing.Size(108, 51)
-        Me.btnBGGID0.TabIndex = 79
-        Me.btnBGGID0.Text = "0"
-        Me.btnBGGID0.UseVisualStyleBackColor = True
+        Me.btnBarcode0.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode0.Location = New System.Drawing.Point(12, 225)
+        Me.btnBarcode0.Name = "btnBarcode0"
+        Me.btnBarcode0.Size = New System.Drawing.Size(108, 51)
+        Me.btnBarcode0.TabIndex = 79
+        Me.btnBarcode0.Text = "0"
+        Me.btnBarcode0.UseVisualStyleBackColor = True
         '
-        'btnBGGID9
+        'btnBarcode9
         '
-        Me.btnBGGID9.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID9.Location = New System.Drawing.Point(126, 168)
-        Me.btnBGGID9.Name = "btnBGGID9"
-        Me.btnBGGID9.Size = New System.Drawing.Size(51, 51)
-        Me.btnBGGID9.TabIndex = 78
-        Me.btnBGGID9.Text = "9"
-        Me.btnBGGID9.UseVisualStyleBackColor = True
+        Me.btnBarcode9.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode9.Location = New System.Drawing.Point(126, 168)
+        Me.btnBarcode9.Name = "btnBarcode9"
+        Me.btnBarcode9.Size = New System.Drawing.Size(51, 51)
+        Me.btnBarcode9.TabIndex = 78
+        Me.btnBarcode9.Text = "9"
+        Me.btnBarcode9.UseVisualStyleBackColor = True
         '
-        'btnBGGID8
+        'btnBarcode8
         '
-        Me.btnBGGID8.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID8.Location = New System.Drawing.Point(69, 168)
-        Me.btnBGGID8.Name = "btnBGGID8"
-        Me.btnBGGID8.Size = New System.Drawing.Size(51, 51)
-        Me.btnBGGID8.TabIndex = 77
-        Me.btnBGGID8.Text = "8"
-        Me.btnBGGID8.UseVisualStyleBackColor = True
+        Me.btnBarcode8.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode8.Location = New System.Drawing.Point(69, 168)
+        Me.btnBarcode8.Name = "btnBarcode8"
+        Me.btnBarcode8.Size = New System.Drawing.Size(51, 51)
+        Me.btnBarcode8.TabIndex = 77
+        Me.btnBarcode8.Text = "8"
+        Me.btnBarcode8.UseVisualStyleBackColor = True
         '
-        'btnBGGID7
+        'btnBarcode7
         '
-        Me.btnBGGID7.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID7.Location = New System.Drawing.Point(12, 168)
-        Me.btnBGGID7.Name = "btnBGGID7"
-        Me.btnBGGID7.Size = New System.Drawing.Size(51, 51)
-        Me.btnBGGID7.TabIndex = 76
-        Me.btnBGGID7.Text = "7"
-        Me.btnBGGID7.UseVisualStyleBackColor = True
+        Me.btnBarcode7.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode7.Location = New System.Drawing.Point(12, 168)
+        Me.btnBarcode7.Name = "btnBarcode7"
+        Me.btnBarcode7.Size = New System.Drawing.Size(51, 51)
+        Me.btnBarcode7.TabIndex = 76
+        Me.btnBarcode7.Text = "7"
+        Me.btnBarcode7.UseVisualStyleBackColor = True
         '
-        'btnBGGID6
+        'btnBarcode6
         '
-        Me.btnBGGID6.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID6.Location = New System.Drawing.Point(128, 111)
-        Me.btnBGGID6.Name = "btnBGGID6"
-        Me.btnBGGID6.Size = New System.Drawing.Size(51, 51)
-        Me.btnBGGID6.TabIndex = 75
-        Me.btnBGGID6.Text = "6"
-        Me.btnBGGID6.UseVisualStyleBackColor = True
+        Me.btnBarcode6.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode6.Location = New System.Drawing.Point(128, 111)
+        Me.btnBarcode6.Name = "btnBarcode6"
+        Me.btnBarcode6.Size = New System.Drawing.Size(51, 51)
+        Me.btnBarcode6.TabIndex = 75
+        Me.btnBarcode6.Text = "6"
+        Me.btnBarcode6.UseVisualStyleBackColor = True
         '
-        'btnBGGID5
+        'btnBarcode5
         '
-        Me.btnBGGID5.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID5.Location = New System.Drawing.Point(69, 111)
-        Me.btnBGGID5.Name = "btnBGGID5"
-        Me.btnBGGID5.Size = New System.Drawing.Size(51, 51)
-        Me.btnBGGID5.TabIndex = 74
-        Me.btnBGGID5.Text = "5"
-        Me.btnBGGID5.UseVisualStyleBackColor = True
+        Me.btnBarcode5.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode5.Location = New System.Drawing.Point(69, 111)
+        Me.btnBarcode5.Name = "btnBarcode5"
+        Me.btnBarcode5.Size = New System.Drawing.Size(51, 51)
+        Me.btnBarcode5.TabIndex = 74
+        Me.btnBarcode5.Text = "5"
+        Me.btnBarcode5.UseVisualStyleBackColor = True
         '
-        'btnBGGID4
+        'btnBarcode4
         '
-        Me.btnBGGID4.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID4.Location = New System.Drawing.Point(12, 111)
-        Me.btnBGGID4.Name = "btnBGGID4"
-        Me.btnBGGID4.Size = New System.Drawing.Size(51, 51)
-        Me.btnBGGID4.TabIndex = 73
-        Me.btnBGGID4.Text = "4"
-        Me.btnBGGID4.UseVisualStyleBackColor = True
+        Me.btnBarcode4.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode4.Location = New System.Drawing.Point(12, 111)
+        Me.btnBarcode4.Name = "btnBarcode4"
+        Me.btnBarcode4.Size = New System.Drawing.Size(51, 51)
+        Me.btnBarcode4.TabIndex = 73
+        Me.btnBarcode4.Text = "4"
+        Me.btnBarcode4.UseVisualStyleBackColor = True
         '
-        'btnBGGID3
+        'btnBarcode3
         '
-        Me.btnBGGID3.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID3.Location = New System.Drawing.Point(126, 54)
-        Me.btnBGGID3.Name = "btnBGGID3"
-        Me.btnBGGID3.Size = New System.Drawing.Size(51, 51)
-        Me.btnBGGID3.TabIndex = 72
-        Me.btnBGGID3.Text = "3"
-        Me.btnBGGID3.UseVisualStyleBackColor = True
+        Me.btnBarcode3.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode3.Location = New System.Drawing.Point(126, 54)
+        Me.btnBarcode3.Name = "btnBarcode3"
+        Me.btnBarcode3.Size = New System.Drawing.Size(51, 51)
+        Me.btnBarcode3.TabIndex = 72
+        Me.btnBarcode3.Text = "3"
+        Me.btnBarcode3.UseVisualStyleBackColor = True
         '
-        'btnBGGID2
+        'btnBarcode2
         '
-        Me.btnBGGID2.AccessibleDescription = ""
-        Me.btnBGGID2.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID2.Location = New System.Drawing.Point(69, 54)
-        Me.btnBGGID2.Name = "btnBGGID2"
-        Me.btnBGGID2.Size = New System.Drawing.Size(51, 51)
-        Me.btnBGGID2.TabIndex = 71
-        Me.btnBGGID2.Text = "2"
-        Me.btnBGGID2.UseVisualStyleBackColor = True
+        Me.btnBarcode2.AccessibleDescription = ""
+        Me.btnBarcode2.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode2.Location = New System.Drawing.Point(69, 54)
+        Me.btnBarcode2.Name = "btnBarcode2"
+        Me.btnBarcode2.Size = New System.Drawing.Size(51, 51)
+        Me.btnBarcode2.TabIndex = 71
+        Me.btnBarcode2.Text = "2"
+        Me.btnBarcode2.UseVisualStyleBackColor = True
         '
-        'btnBGGID1
+        'btnBarcode1
         '
-        Me.btnBGGID1.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnBGGID1.Location = New System.Drawing.Point(12, 54)
-        Me.btnBGGID1.Name = "btnBGGID1"
-        Me.btnBGGID1.Size = New System.Drawing.Size(51, 51)
-        Me.btnBGGID1.TabIndex = 70
-        Me.btnBGGID1.Text = "1"
-        Me.btnBGGID1.UseVisualStyleBackColor = True
+        Me.btnBarcode1.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBarcode1.Location = New System.Drawing.Point(12, 54)
+        Me.btnBarcode1.Name = "btnBarcode1"
+        Me.btnBarcode1.Size = New System.Drawing.Size(51, 51)
+        Me.btnBarcode1.TabIndex = 70
+        Me.btnBarcode1.Text = "1"
+        Me.btnBarcode1.UseVisualStyleBackColor = True
         '
-        'tbBGGID
+        'tbBarcode
         '
-        Me.tbBGGID.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tbBGGID.Location = New System.Drawing.Point(12, 12)
-        Me.tbBGGID.Name = "tbBGGID"
-        Me.tbBGGID.Size = New System.Drawing.Size(279, 36)
-        Me.tbBGGID.TabIndex = 0
+        Me.tbBarcode.Font = New System.Drawing.Font("Tahoma", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbBarcode.Location = New System.Drawing.Point(12, 12)
+        Me.tbBarcode.Name = "tbBarcode"
+        Me.tbBarcode.Size = New System.Drawing.Size(279, 36)
+        Me.tbBarcode.TabIndex = 0
         '
         'Button2
         '
@@ -192,17 +192,17 @@ Partial Class frmBarcodeCapture
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.btnBGGID0)
-        Me.Controls.Add(Me.tbBGGID)
-        Me.Controls.Add(Me.btnBGGID9)
-        Me.Controls.Add(Me.btnBGGID1)
-        Me.Controls.Add(Me.btnBGGID8)
-        Me.Controls.Add(Me.btnBGGID2)
-        Me.Controls.Add(Me.btnBGGID7)
-        Me.Controls.Add(Me.btnBGGID3)
-        Me.Controls.Add(Me.btnBGGID6)
-        Me.Controls.Add(Me.btnBGGID4)
-        Me.Controls.Add(Me.btnBGGID5)
+        Me.Controls.Add(Me.btnBarcode0)
+        Me.Controls.Add(Me.tbBarcode)
+        Me.Controls.Add(Me.btnBarcode9)
+        Me.Controls.Add(Me.btnBarcode1)
+        Me.Controls.Add(Me.btnBarcode8)
+        Me.Controls.Add(Me.btnBarcode2)
+        Me.Controls.Add(Me.btnBarcode7)
+        Me.Controls.Add(Me.btnBarcode3)
+        Me.Controls.Add(Me.btnBarcode6)
+        Me.Controls.Add(Me.btnBarcode4)
+        Me.Controls.Add(Me.btnBarcode5)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -215,17 +215,17 @@ Partial Class frmBarcodeCapture
 
     End Sub
     Friend WithEvents Button1 As Button
-    Friend WithEvents btnBGGID0 As System.Windows.Forms.Button
-    Friend WithEvents btnBGGID9 As System.Windows.Forms.Button
-    Friend WithEvents btnBGGID8 As System.Windows.Forms.Button
-    Friend WithEvents btnBGGID7 As System.Windows.Forms.Button
-    Friend WithEvents btnBGGID6 As System.Windows.Forms.Button
-    Friend WithEvents btnBGGID5 As System.Windows.Forms.Button
-    Friend WithEvents btnBGGID4 As System.Windows.Forms.Button
-    Friend WithEvents btnBGGID3 As System.Windows.Forms.Button
-    Friend WithEvents btnBGGID2 As System.Windows.Forms.Button
-    Friend WithEvents btnBGGID1 As System.Windows.Forms.Button
-    Friend WithEvents tbBGGID As System.Windows.Forms.TextBox
+    Friend WithEvents btnBarcode0 As System.Windows.Forms.Button
+    Friend WithEvents btnBarcode9 As System.Windows.Forms.Button
+    Friend WithEvents btnBarcode8 As System.Windows.Forms.Button
+    Friend WithEvents btnBarcode7 As System.Windows.Forms.Button
+    Friend WithEvents btnBarcode6 As System.Windows.Forms.Button
+    Friend WithEvents btnBarcode5 As System.Windows.Forms.Button
+    Friend WithEvents btnBarcode4 As System.Windows.Forms.Button
+    Friend WithEvents btnBarcode3 As System.Windows.Forms.Button
+    Friend WithEvents btnBarcode2 As System.Windows.Forms.Button
+    Friend WithEvents btnBarcode1 As System.Windows.Forms.Button
+    Friend WithEvents tbBarcode As System.Windows.Forms.TextBox
     Friend WithEvents Button2 As Button
     Friend WithEvents Button3 As Button
 End Class

@@ -54,22 +54,22 @@ Public Class LookupTests
         Dim add As frmAddNewGame = Forms.frmAddNewGame
         add.Show()
         Dim capture As frmBarcodeCapture = OpenCapture(add)
-        For Each key As Button In {capture.btnBGGID1, capture.btnBGGID2, capture.btnBGGID3, capture.btnBGGID4, capture.btnBGGID5, capture.btnBGGID6, capture.btnBGGID7, capture.btnBGGID8, capture.btnBGGID9, capture.btnBGGID0}
+        For Each key As Button In {capture.btnBarcode1, capture.btnBarcode2, capture.btnBarcode3, capture.btnBarcode4, capture.btnBarcode5, capture.btnBarcode6, capture.btnBarcode7, capture.btnBarcode8, capture.btnBarcode9, capture.btnBarcode0}
             key.PerformClick()
         Next
-        Assert.That(capture.tbBGGID.Text, [Is].EqualTo("1234567890"))
+        Assert.That(capture.tbBarcode.Text, [Is].EqualTo("1234567890"))
         Assert.That(capture.Visible)
         Assert.That(capture.DialogResult, [Is].EqualTo(DialogResult.None))
 
         capture.Button1.PerformClick()
-        Assert.That(capture.tbBGGID.Text, [Is].EqualTo("123456789"))
+        Assert.That(capture.tbBarcode.Text, [Is].EqualTo("123456789"))
 
-        capture.tbBGGID.Text = "   "
+        capture.tbBarcode.Text = "   "
         Assert.That(MessageFrom(Sub() capture.Button2.PerformClick()), [Is].EqualTo("Please enter a valid barcode."))
         Assert.That(capture.Visible)
         Assert.That(Open(Of FormResults)(), [Is].Empty)
 
-        capture.tbBGGID.Text = Known
+        capture.tbBarcode.Text = Known
         capture.Button2.PerformClick()
         Assert.That(capture.IsDisposed)
         Assert.That(Open(Of FormResults)().Count, [Is].EqualTo(1))
@@ -84,7 +84,7 @@ Public Class LookupTests
         Dim add As frmAddNewGame = Forms.frmAddNewGame
         add.Show()
         Dim capture As frmBarcodeCapture = OpenCapture(add)
-        capture.tbBGGID.Text = Known
+        capture.tbBarcode.Text = Known
         capture.Button2.PerformClick()
         Dim results As FormResults = Open(Of FormResults)().Single()
         Assert.That(PumpUntil(Function() results.lvResults.Items.Count > 0))
@@ -110,7 +110,7 @@ Public Class LookupTests
         Dim add As frmAddNewGame = Forms.frmAddNewGame
         add.Show()
         Dim capture As frmBarcodeCapture = OpenCapture(add)
-        capture.tbBGGID.Text = "1111111111111"
+        capture.tbBarcode.Text = "1111111111111"
         Assert.That(MessageFrom(Sub() capture.Button2.PerformClick()), [Is].EqualTo("No results found."))
         Assert.That(PumpUntil(Function() Open(Of FormResults)().Count = 0))
     End Sub
