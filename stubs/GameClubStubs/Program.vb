@@ -24,7 +24,7 @@ Module Program
                 Answer(context)
             Catch ex As Exception
                 Console.WriteLine(ex)
-                Reply(context, 500, "text/plain", Encoding.UTF8.GetBytes(ex.Message))
+                Reply(context, HttpStatusCode.InternalServerError, "text/plain", Encoding.UTF8.GetBytes(ex.Message))
             End Try
         Loop
     End Sub
@@ -44,19 +44,19 @@ Module Program
         End Select
 
         If json IsNot Nothing Then
-            Reply(context, 200, "application/json", Encoding.UTF8.GetBytes(json))
+            Reply(context, HttpStatusCode.OK, "application/json", Encoding.UTF8.GetBytes(json))
         ElseIf route.StartsWith("/xmlapi/boardgame/") Then
-            Reply(context, 200, "text/xml", Encoding.UTF8.GetBytes(BoardGame(route.Substring(18))))
+            Reply(context, HttpStatusCode.OK, "text/xml", Encoding.UTF8.GetBytes(BoardGame(route.Substring(18))))
         ElseIf route.StartsWith("/dev/upc/") Then
             If String.IsNullOrEmpty(context.Request.Headers("x-api-key")) Then
-                Reply(context, 401, "application/json", Encoding.UTF8.GetBytes("{""error"": ""missing x-api-key""}"))
+                Reply(context, HttpStatusCode.Unauthorized, "application/json", Encoding.UTF8.GetBytes("{""error"": ""missing x-api-key""}"))
             Else
-                Reply(context, 200, "application/json", Encoding.UTF8.GetBytes(Upc(route.Substring(9))))
+                Reply(context, HttpStatusCode.OK, "application/json", Encoding.UTF8.GetBytes(Upc(route.Substring(9))))
             End If
         ElseIf route.StartsWith("/thumbs/") Then
-            Reply(context, 200, "image/png", File.ReadAllBytes(Path.Combine(dataFolder, "blank.png")))
+            Reply(context, HttpStatusCode.OK, "image/png", File.ReadAllBytes(Path.Combine(dataFolder, "blank.png")))
         Else
-            Reply(context, 404, "text/plain", Encoding.UTF8.GetBytes("Not found"))
+            Reply(context, HttpStatusCode.NotFound, "text/plain", Encoding.UTF8.GetBytes("Not found"))
         End If
     End Sub
 
@@ -116,7 +116,7 @@ Module Program
         Return answer.ToString()
     End Function
 
-    Private Sub Reply(context As HttpListenerContext, status As Integer, contentType As String, body As Byte())
+    Private Sub Reply(context As HttpListenerContext, status As HttpStatusCode, contentType As String, body As Byte())
         context.Response.StatusCode = status
         context.Response.ContentType = contentType
         context.Response.ContentLength64 = body.Length
