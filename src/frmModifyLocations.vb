@@ -220,7 +220,7 @@ Public Class frmModifyLocations
 
     End Sub
 
-    Private Sub btnBGGID1_Click(sender As Object, e As EventArgs) Handles btnBGGID1.Click, btnBGGID2.Click, btnBGGID3.Click, btnBGGID4.Click, btnBGGID5.Click, btnBGGID6.Click, btnBGGID7.Click, btnBGGID8.Click, btnBGGID9.Click, btnBGGID0.Click
+    Private Sub btnBGGID_Click(sender As Object, e As EventArgs) Handles btnBGGID1.Click, btnBGGID2.Click, btnBGGID3.Click, btnBGGID4.Click, btnBGGID5.Click, btnBGGID6.Click, btnBGGID7.Click, btnBGGID8.Click, btnBGGID9.Click, btnBGGID0.Click
         ' One handler serves all ten digit keys and appends the button's caption, so each caption
         ' must be just its digit.
         Me.tbBGGID.Text &= DirectCast(sender, Button).Text
